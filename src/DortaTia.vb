@@ -246,7 +246,7 @@ Public Class DortaTia
                     xmlDocStore = New System.Xml.XmlDocument
                     xmlDocStore.LoadXml(SQLStr)
                 Else
-                    Throw New System.ApplicationException(BX1Header & " - ssp_GetStoreDetails4PrintOut")
+                    Throw New System.ApplicationException(SQLStr & " - ssp_GetStoreDetails4PrintOut")
                 End If
             Else
                 ' A normal print needs a non-zero StoreCode. Otherwise no store document is loaded
@@ -257,7 +257,7 @@ Public Class DortaTia
                         xmlDocStore = New System.Xml.XmlDocument
                         xmlDocStore.LoadXml(SQLStr)
                     Else
-                        Throw New System.ApplicationException(BX1Header & " - ssp_GetStoreDetails4PrintOut")
+                        Throw New System.ApplicationException(SQLStr & " - ssp_GetStoreDetails4PrintOut")
                     End If
                 End If
             End If
@@ -280,7 +280,7 @@ Public Class DortaTia
                     xmlDocCust = New System.Xml.XmlDocument
                     xmlDocCust.LoadXml(Custstr)
                 Else
-                    Throw New System.ApplicationException(BX1Header & " - ssp_GetCustomerDetails4Quavilor")
+                    Throw New System.ApplicationException(Custstr & " - ssp_GetCustomerDetails4Quavilor")
                 End If
             Else
                 ' For a walk-in, every customer attribute is set to an empty value. This keeps
