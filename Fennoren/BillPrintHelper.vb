@@ -4,11 +4,11 @@ Namespace Web.Util4BillPrint
     ''' text where the call fails.
     ''' </summary>
     Public Class BillPrintHelper
-        Public Shared Function GetBillCopyHeader4Print(ByVal con As DbConnection, ByVal ht As Hashtable, ByVal copies As Integer) As String
+        Public Shared Function GetBillCopyHeader4Print(ByVal con As DbConnection, ByVal ht As Hashtable, ByVal n As Integer) As String
             Return GetResult(con, "ssp_BillCopyHeader4Print", ht)
         End Function
 
-        Public Shared Function GetBillCopyDetail4Print(ByVal con As DbConnection, ByVal ht As Hashtable, ByVal copies As Integer) As String
+        Public Shared Function GetBillCopyDetail4Print(ByVal con As DbConnection, ByVal ht As Hashtable, ByVal n As Integer) As String
             Return GetResult(con, "ssp_BillCopyDetail4Print", ht)
         End Function
 

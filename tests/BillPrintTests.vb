@@ -117,9 +117,11 @@ Public Class BillPrintTests
     End Sub
 
     <Fact>
-    Public Sub MissingBillFailsWithTheStepReached()
+    Public Sub MissingBillOrStoreFailsWithTheStepReached()
         Dim ex As ApplicationException = Assert.Throws(Of ApplicationException)(Function() Print(1, 999))
         Assert.EndsWith("ssp_BillCopyHeader4Print   2", ex.Message)
+        ex = Assert.Throws(Of ApplicationException)(Function() Print(1, 1001, "TestPrint|9"))
+        Assert.Equal(" - ssp_GetStoreDetails4PrintOut   3", ex.Message)
         Using example As Process = Process.Start(New ProcessStartInfo("mono", Path.Combine(Site, "bin", "Example.exe") & " 1 1 2024-03-15 A 999") With {.UseShellExecute = False, .RedirectStandardError = True})
             Assert.Contains("ssp_BillCopyHeader4Print", example.StandardError.ReadToEnd())
             example.WaitForExit()

@@ -3,11 +3,9 @@
 ' controls, texts, data source and bindings, so that a host can read the filled report; it draws nothing.
 Namespace DevExpress.XtraReports.UI
     Public Class XtraReport
-        Inherits Component
-        Implements ISupportInitialize
+        Inherits XRControl
 
         Public ReadOnly Property Bands As New List(Of Band)
-        Public Property Font As Font
         Public Property Landscape As Boolean
         Public Property Margins As System.Drawing.Printing.Margins
         Public Property PageHeight As Integer
@@ -17,12 +15,6 @@ Namespace DevExpress.XtraReports.UI
         Public Property DataSource As Object
         Public Property DataMember As String
         Public ReadOnly Property Watermark As New Drawing.Watermark
-
-        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
-        End Sub
-
-        Public Sub EndInit() Implements ISupportInitialize.EndInit
-        End Sub
     End Class
 
     Public Class StyleProperties
@@ -54,6 +46,7 @@ Namespace DevExpress.XtraReports.UI
     End Class
 
     Public Class XRControl
+        Inherits Component
         Implements ISupportInitialize
 
         Public Property Name As String
