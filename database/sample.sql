@@ -14,10 +14,11 @@ INSERT INTO dbo.StoreOptions VALUES
  (2, 'WaterMarkText', 'VOID'),
  (2, 'EncryptMobile&Email', '1');
 
--- Customer 6's mobile, 9811122233, is encrypted with the site's CryptographyKey.
+-- The mobiles of customers 6 (9811122233) and 7 (9899001122) are encrypted with the site's CryptographyKey.
 INSERT INTO dbo.Customers VALUES
  (5, 'Ravi Kumar', '45, Lake View Road', 'K K Nagar', 'Near Bus Depot', 'Chennai', '600078', '044-24341234', '9876543210'),
- (6, 'Meena Sharma', '3, Pusa Road', '', '', 'New Delhi', '0', '', '6bxDdtvIfGFH0CHBcdJKoYjiHlhp5zDjoseuwb9mTeI=');
+ (6, 'Meena Sharma', '3, Pusa Road', '', '', 'New Delhi', '0', '', '6bxDdtvIfGFH0CHBcdJKoYjiHlhp5zDjoseuwb9mTeI='),
+ (7, 'Arjun Mehta', '18, Rajendra Place', '', '', 'New Delhi', '110008', '011-25761234', 'n8c/0cZqaRI2PFg2HS9RSXK1ZyQOppnBpADtTVEoq64=');
 
 INSERT INTO dbo.BillHeader (BillDate, BillSeries, BillNumber, StoreCode, TransId, TransactionValidity, CustomerCode,
     CustomerName, CAddress1, CAddress2, CAddress3, CPhone, DoctorName, PatientName, GSTNumber, StoreGSTIN,
@@ -31,6 +32,9 @@ INSERT INTO dbo.BillHeader (BillDate, BillSeries, BillNumber, StoreCode, TransId
  -- A1003: a customer with an encrypted mobile at store 2, with UTGST and CGST.
  ('2024-03-15', 'A', 1003, 2, 60, 0, 6, '', '', '', '', '', '', '', '', '07AABCF5678G1Z9', 'Delhi', '07',
   120.00, 0, 3, 0, 6.43, 0, 6.43, 0),
+ -- A1005: a customer with a landline and an encrypted mobile at store 2, no tax.
+ ('2024-03-15', 'A', 1005, 2, 1, 0, 7, '', '', '', '', '', '', '', '', '07AABCF5678G1Z9', 'Delhi', '07',
+  10.00, 0, 0, 0, 0, 0, 0, 0),
  -- A1004: a walk-in's sale of five items with no tax.
  ('2024-03-15', 'A', 1004, 1, 60, 0, 0, 'Walk-in', '', '', '', '0', '', '', '', '', '', '', 50.00, 0, 0, 0, 0, 0, 0, 0);
 
@@ -40,6 +44,7 @@ INSERT INTO dbo.BillDetail VALUES
  ('2024-03-15', 'A', 1001, 1, 3, 'Insulin Pen 3ml', '30043110', 'IN7781', '2025-06-30', 1, 0, 1034.60, 1034.60, 'GST 12%', 110.86, 0, 1034.60),
  ('2024-03-15', 'A', 1002, 1, 1, 'Glucometer Strips 50s', '38220090', 'GS1120', '2025-10-31', 2, 0, 120.00, 240.00, 'GST 12%', 25.71, 0, 240.00),
  ('2024-03-15', 'A', 1003, 2, 1, 'Hand Sanitizer 200ml', '38089400', 'HS0451', '2026-01-31', 1, 0, 120.00, 120.00, 'GST 12%', 12.86, 0, 120.00),
+ ('2024-03-15', 'A', 1005, 2, 1, 'Cotton Roll 50g', '30051090', 'CR1', NULL, 1, 0, 10.00, 10.00, 'NIL', 0, 0, 10.00),
  ('2024-03-15', 'A', 1004, 1, 1, 'Cotton Roll 50g', '30051090', 'CR1', NULL, 1, 0, 10.00, 10.00, 'NIL', 0, 0, 10.00),
  ('2024-03-15', 'A', 1004, 1, 2, 'Bandage 5cm', '30059090', 'BD2', NULL, 1, 0, 10.00, 10.00, 'NIL', 0, 0, 10.00),
  ('2024-03-15', 'A', 1004, 1, 3, 'Gauze Swab', '30059040', 'GZ3', NULL, 1, 0, 10.00, 10.00, 'NIL', 0, 0, 10.00),
@@ -54,6 +59,7 @@ INSERT INTO dbo.BillPayments VALUES
  ('2024-03-15', 'A', 1001, 1, 'GV', '', 'GV1001', 100.00, 0),
  ('2024-03-15', 'A', 1002, 1, 'Cash', '', '', 240.00, 0),
  ('2024-03-15', 'A', 1003, 2, 'Cash', '', '', 120.00, 0),
- ('2024-03-15', 'A', 1004, 1, 'Cash', '', '', 50.00, 0);
+ ('2024-03-15', 'A', 1004, 1, 'Cash', '', '', 50.00, 0),
+ ('2024-03-15', 'A', 1005, 2, 'Cash', '', '', 10.00, 0);
 
 INSERT INTO dbo.CPaymentInformation VALUES ('2024-03-15', 'A', 1001, 1, 5, 200.00, 'Pay by month end');

@@ -395,14 +395,16 @@ Public Class DortaTia
                 BillReport.Watermark.TextDirection = DevExpress.XtraPrinting.Drawing.DirectionMode.Horizontal
                 BillReport.Watermark.Text = Helper.GetOptionValue4ParamKey("WaterMarkText", Print_StoreCode, Con, Nothing)
                 BillReport.Watermark.TextTransparency = 70
-                ' TransId 1 and 55 are retail invoices and 2 is a sales return. A cancelled bill
-                ' with any other TransId keeps the heading chosen earlier.
+                ' TransId 1 and 55 are retail invoices and 2 and 56 are sales returns. A cancelled
+                ' bill with any other TransId keeps the heading chosen earlier.
                 If (bhNode.Attributes("TransId").Value = "1") Then
                     heading = " Retail Invoice CANCELLED"
                 ElseIf (bhNode.Attributes("TransId").Value = "2") Then
                     heading = "Sales Return CANCELLED"
                 ElseIf (bhNode.Attributes("TransId").Value = "55") Then
                     heading = "Retail Invoice CANCELLED"
+                ElseIf (bhNode.Attributes("TransId").Value = "56") Then
+                    heading = "Sales Return CANCELLED"
                 End If
                 BillReport.Watermark.ShowBehind = True
             Else
@@ -444,7 +446,11 @@ Public Class DortaTia
 
                 If (Not (custNode.Attributes("CALandLine").Value = "" Or custNode.Attributes("CALandLine").Value = "0")) And (Not custNode.Attributes("CAMobile").Value = "") And Not (custNode.Attributes("CAMobile").Value = "0") Then
 
-                    BillReport.lblMblNum.Text = custNode.Attributes("CALandLine").Value & "/" & custNode.Attributes("CAMobile").Value
+                    If Helper.GetOptionValue4ParamKey("EncryptMobile&Email", Print_StoreCode, Con, Nothing) = 1 Then
+                        BillReport.lblMblNum.Text = custNode.Attributes("CALandLine").Value & "/" & Cryptography.DecryptData(custNode.Attributes("CAMobile").Value)
+                    Else
+                        BillReport.lblMblNum.Text = custNode.Attributes("CALandLine").Value & "/" & custNode.Attributes("CAMobile").Value
+                    End If
 
                 Else
                     If Not (custNode.Attributes("CAMobile").Value = "" Or custNode.Attributes("CAMobile").Value = "0") Then
@@ -678,7 +684,7 @@ Public Class DortaTia
                 Cmd.CommandText = "SELECT CPI.Amount,ISNULL(C.CustomerName,'') AS CustomerName ,ISNULL(CPI.Remarks,'') AS Remarks " & _
                                   "FROM dbo.CPaymentInformation CPI " & _
                                   "LEFT JOIN dbo.Customers C ON C.CustomerCode = CPI.CustomerCode " & _
-                                  "WHERE CPI.TransDate = '" & Print_TransactionDate.ToString("dd-MMM-yyyy") & "' AND CPI.TransSeries = @TransSeries AND CPI.TransNumber = " & Print_TransactionNumber & " AND CPI.StoreCode = " & Print_StoreCode
+                                  "WHERE CPI.TransDate = '" & Print_TransactionDate.ToString("dd-MMM-yyyy", System.Globalization.CultureInfo.InvariantCulture) & "' AND CPI.TransSeries = @TransSeries AND CPI.TransNumber = " & Print_TransactionNumber & " AND CPI.StoreCode = " & Print_StoreCode
                 Dim seriesParam As DbParameter = Cmd.CreateParameter
                 seriesParam.ParameterName = "@TransSeries"
                 ' A Nothing series is sent as an empty string.

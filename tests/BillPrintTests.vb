@@ -104,6 +104,7 @@ Public Class BillPrintTests
     <Fact>
     Public Sub EncryptedMobilePrintsDecrypted()
         Assert.Contains("lblMblNum: 9811122233", Print(2, 1003))
+        Assert.Contains("lblMblNum: 011-25761234/9899001122", Print(2, 1005))
     End Sub
 
     <Fact>
