@@ -1,4 +1,0 @@
-Partial Class RBill4Sce
-    Inherits DevExpress.XtraReports.UI.XtraReport
-
-End Class
