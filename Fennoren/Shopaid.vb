@@ -14,9 +14,6 @@ Namespace Shopaid
         Public Property Remarks As String
     End Class
 
-    Public Class SaleInfo
-    End Class
-
     Public Class Customer
         ''' <summary>
         ''' Loads the customer that the filter names, e.g. "CustomerCode=5"; the value is passed as a

@@ -115,35 +115,23 @@ Public Class DortaTia
     ''' Finally.
     ''' </summary>
     Public Function CreatePrint() As Object Implements IBillPrint.CreatePrint
-        Dim xmldoc As New System.Xml.XmlDocument
         Dim da As DbDataAdapter = Nothing
         Dim xmlDocBSM4Print As System.Xml.XmlDocument = Nothing
         Dim DataRows() As DataRow = Nothing
-        Dim tr As System.Xml.XmlNode
-        Dim setupValue As String
         Dim customerCode As String
         Dim customerGroupCode As String
-        Dim street As String = ""
         Dim sbAddlDisc As New StringBuilder
-        Dim rtnInvoice As RBill4Sce = Nothing
         Dim pInformation As CPaymentInformation = Nothing
         Dim Customer As Customer = Nothing
-        Dim custName As String = ""
         Dim dr As System.Data.DataRow
-        Dim xmlDocCustDetailsNode As System.Xml.XmlDocument
         Dim bhNode As System.Xml.XmlNode
         Dim dsMain As DataSet
         Dim custNode As System.Xml.XmlNode
-        Dim raddress, custPhone As String
         Dim xmlDocCust As System.Xml.XmlDocument
         Dim Custstr As String
         Dim xmlDocDetail As System.Xml.XmlDocument
-        Dim BSMstr As String
         Dim xmlDocStore As System.Xml.XmlDocument
         Dim Storestr As String
-        Dim imgFilePath As String
-        Dim imgsiz As String
-        Dim imgalgnt As String
         Dim heading As String = ""
         Dim ht As Hashtable
         Dim SQLStr As String
@@ -154,10 +142,7 @@ Public Class DortaTia
         Dim sContact As New StringBuilder
         Dim BillReport As RBill4Sce
         Dim tcount As Integer
-        Dim salInfo As SaleInfo = Nothing
         Dim sr As System.IO.StringReader
-        Dim bchNode As System.Xml.XmlNode
-        Dim confirmflag As String
 
         'to calculate the total amt from dt
         Dim detailTotalAmount As Double = 0.0
@@ -166,8 +151,6 @@ Public Class DortaTia
 
 
         Dim invokedcommand As String = Nothing
-
-        Dim ModeReference As String = ""
 
 
         Try
