@@ -158,8 +158,7 @@ Public Class DortaTia
 
             ' invokedcommand holds the last step reached. The catch blocks append it to the error
             ' message, which shows how far the print got before it failed.
-            Const startStatus As String = "1"
-            invokedcommand = startStatus
+            invokedcommand = "1"
 
             Con = Helper.GetConnection
             If Not (Con.State = ConnectionState.Open) Then
@@ -182,8 +181,8 @@ Public Class DortaTia
             ' Both helpers return XML text on success and other text on failure. The
             ' Contains("<BillInfo>") checks below tell the two apart, and anything else is raised
             ' with the procedure name attached.
-            Dim BX1Header As String = CStr(BillPrintHelper.GetBillCopyHeader4Print(Con, ht, 2))
-            Dim BX1Detail As String = CStr(BillPrintHelper.GetBillCopyDetail4Print(Con, ht, 2))
+            Dim BX1Header As String = BillPrintHelper.GetBillCopyHeader4Print(Con, ht, 2)
+            Dim BX1Detail As String = BillPrintHelper.GetBillCopyDetail4Print(Con, ht, 2)
 
             invokedcommand = "2"
 
