@@ -119,7 +119,7 @@ Public Class DortaTia
         Dim xmlDocBSM4Print As System.Xml.XmlDocument = Nothing
         Dim DataRows() As DataRow = Nothing
         Dim customerCode As String
-        Dim customerGroupCode As String
+        Dim invoiceNumber As String
         Dim sbAddlDisc As New StringBuilder
         Dim pInformation As CPaymentInformation = Nothing
         Dim Customer As Customer = Nothing
@@ -134,10 +134,9 @@ Public Class DortaTia
         Dim Storestr As String
         Dim heading As String = ""
         Dim ht As Hashtable
-        Dim SQLStr As String
         Dim precision4Trans As String
         Dim precision4Report As String
-        Dim StorechkNode As System.Xml.XmlNode
+        Dim storeNode As System.Xml.XmlNode
         Dim storename As String = ""
         Dim sContact As New StringBuilder
         Dim BillReport As RBill4Sce
@@ -175,7 +174,7 @@ Public Class DortaTia
 
             ' The invoice number printed on the bill is the series followed by the number, e.g.
             ' series "A" and number 1234 give "A1234".
-            customerGroupCode = Print_TransactionSeries & Print_TransactionNumber
+            invoiceNumber = Print_TransactionSeries & Print_TransactionNumber
 
 
             ' Both helpers return XML text on success and other text on failure. The
@@ -223,23 +222,23 @@ Public Class DortaTia
 
 
             If TestPrint = "TestPrint" Then
-                SQLStr = BillPrintHelper.GetResult4StoredProcedure("ssp_GetStoreDetails4PrintOut", TestPrintStore)
-                If SQLStr.Contains("<StoreDetails>") Then
+                Storestr = BillPrintHelper.GetResult4StoredProcedure("ssp_GetStoreDetails4PrintOut", TestPrintStore)
+                If Storestr.Contains("<StoreDetails>") Then
                     xmlDocStore = New System.Xml.XmlDocument
-                    xmlDocStore.LoadXml(SQLStr)
+                    xmlDocStore.LoadXml(Storestr)
                 Else
-                    Throw New System.ApplicationException(SQLStr & " - ssp_GetStoreDetails4PrintOut")
+                    Throw New System.ApplicationException(Storestr & " - ssp_GetStoreDetails4PrintOut")
                 End If
             Else
                 ' A normal print needs a non-zero StoreCode. Otherwise no store document is loaded
                 ' and the store node lookup below cannot succeed.
                 If Not StoreCode = 0 Then
-                    SQLStr = BillPrintHelper.GetResult4StoredProcedure("ssp_GetStoreDetails4PrintOut", StoreCode)
-                    If SQLStr.Contains("<StoreDetails>") Then
+                    Storestr = BillPrintHelper.GetResult4StoredProcedure("ssp_GetStoreDetails4PrintOut", StoreCode)
+                    If Storestr.Contains("<StoreDetails>") Then
                         xmlDocStore = New System.Xml.XmlDocument
-                        xmlDocStore.LoadXml(SQLStr)
+                        xmlDocStore.LoadXml(Storestr)
                     Else
-                        Throw New System.ApplicationException(SQLStr & " - ssp_GetStoreDetails4PrintOut")
+                        Throw New System.ApplicationException(Storestr & " - ssp_GetStoreDetails4PrintOut")
                     End If
                 End If
             End If
@@ -247,7 +246,7 @@ Public Class DortaTia
 
             ' The XPath "//" searches the whole document and returns the first Store node. All
             ' store attributes read below must exist on it.
-            storechknode = xmlDocStore.DocumentElement.SelectSingleNode("//StoreDetails/Store")
+            storeNode = xmlDocStore.DocumentElement.SelectSingleNode("//StoreDetails/Store")
             bhNode = xmlDocBSM4Print.DocumentElement.SelectSingleNode("//BillInfo/BillHeader")
 
             Trace.Write("BillHeaderNode")
@@ -286,10 +285,10 @@ Public Class DortaTia
             invokedcommand = "6"
             ' The brand name is preferred over the store name. The same value is reused for the
             ' "For <store>" signature line.
-            If Not storechknode.Attributes("StoreBrandName").Value = "" Then
-                storename = storechknode.Attributes("StoreBrandName").Value
+            If Not storeNode.Attributes("StoreBrandName").Value = "" Then
+                storename = storeNode.Attributes("StoreBrandName").Value
             Else
-                storename = storechknode.Attributes("StoreName").Value
+                storename = storeNode.Attributes("StoreName").Value
             End If
 
             BillReport = New RBill4Sce
@@ -301,66 +300,66 @@ Public Class DortaTia
             Else
                 heading = Helper.GetOptionValue4ParamKey("BillHeaderMessage1", StoreCode, Con, Nothing)
             End If
-            BillReport.lblBranch.Text = storechknode.Attributes("StoreName").Value
-            BillReport.CellStoreBrand.Text = storechknode.Attributes("StoreBrandName1").Value
+            BillReport.lblBranch.Text = storeNode.Attributes("StoreName").Value
+            BillReport.CellStoreBrand.Text = storeNode.Attributes("StoreBrandName1").Value
 
             ' Each address part is followed by a comma, and empty parts are skipped entirely. City
             ' and pincode close the line as "City - 600001." or just "City.".
-            If Not storechknode.Attributes("Address1").Value = "" Then
-                sContact.Append(storechknode.Attributes("Address1").Value & ",")
+            If Not storeNode.Attributes("Address1").Value = "" Then
+                sContact.Append(storeNode.Attributes("Address1").Value & ",")
             End If
 
 
-            If Not storechknode.Attributes("Address2").Value = "" Then
-                sContact.Append(storechknode.Attributes("Address2").Value & ",")
+            If Not storeNode.Attributes("Address2").Value = "" Then
+                sContact.Append(storeNode.Attributes("Address2").Value & ",")
 
             End If
 
-            If Not storechknode.Attributes("Address3").Value = "" Then
-                sContact.Append(storechknode.Attributes("Address3").Value & ",")
+            If Not storeNode.Attributes("Address3").Value = "" Then
+                sContact.Append(storeNode.Attributes("Address3").Value & ",")
 
             End If
 
-            If (Not storechknode.Attributes("CityName").Value = "") And (Not storechknode.Attributes("Pincode").Value = "") Then
-                sContact.Append(storechknode.Attributes("CityName").Value & " - " & storechknode.Attributes("Pincode").Value & "." & vbCrLf)
+            If (Not storeNode.Attributes("CityName").Value = "") And (Not storeNode.Attributes("Pincode").Value = "") Then
+                sContact.Append(storeNode.Attributes("CityName").Value & " - " & storeNode.Attributes("Pincode").Value & "." & vbCrLf)
             Else
-                sContact.Append(storechknode.Attributes("CityName").Value & "." & vbCrLf)
+                sContact.Append(storeNode.Attributes("CityName").Value & "." & vbCrLf)
             End If
 
             ' The phone line shows both numbers when both are present, or whichever one exists. A
             ' line break is always appended, so the fax/email text starts on its own line.
-            If (Not storechknode.Attributes("Mobile").Value = "") And (Not storechknode.Attributes("LandLine").Value = "") Then
-                sContact.Append("Mobile : " & storechknode.Attributes("Mobile").Value & " , Telephone No : " & storechknode.Attributes("LandLine").Value)
+            If (Not storeNode.Attributes("Mobile").Value = "") And (Not storeNode.Attributes("LandLine").Value = "") Then
+                sContact.Append("Mobile : " & storeNode.Attributes("Mobile").Value & " , Telephone No : " & storeNode.Attributes("LandLine").Value)
 
             Else
-                If Not storechknode.Attributes("Mobile").Value = "" Then
-                    sContact.Append("Mobile : " & storechknode.Attributes("Mobile").Value & " ")
+                If Not storeNode.Attributes("Mobile").Value = "" Then
+                    sContact.Append("Mobile : " & storeNode.Attributes("Mobile").Value & " ")
                 Else
-                    If Not storechknode.Attributes("LandLine").Value = "" Then
-                        sContact.Append("Telephone No : " & storechknode.Attributes("LandLine").Value & " ")
+                    If Not storeNode.Attributes("LandLine").Value = "" Then
+                        sContact.Append("Telephone No : " & storeNode.Attributes("LandLine").Value & " ")
                     End If
                 End If
             End If
             sContact.Append(vbCrLf)
 
 
-            If (Not storechknode.Attributes("Fax").Value = "") And (Not storechknode.Attributes("Email").Value = "") Then
-                sContact.Append("Fax : " & storechknode.Attributes("Fax").Value & " , Email : " & storechknode.Attributes("Email").Value)
+            If (Not storeNode.Attributes("Fax").Value = "") And (Not storeNode.Attributes("Email").Value = "") Then
+                sContact.Append("Fax : " & storeNode.Attributes("Fax").Value & " , Email : " & storeNode.Attributes("Email").Value)
 
             Else
-                If Not storechknode.Attributes("Fax").Value = "" Then
-                    sContact.Append("Fax : " & storechknode.Attributes("Fax").Value & " ")
+                If Not storeNode.Attributes("Fax").Value = "" Then
+                    sContact.Append("Fax : " & storeNode.Attributes("Fax").Value & " ")
                 Else
-                    If Not storechknode.Attributes("Email").Value = "" Then
-                        sContact.Append("Email :  " & storechknode.Attributes("Email").Value & " ")
+                    If Not storeNode.Attributes("Email").Value = "" Then
+                        sContact.Append("Email :  " & storeNode.Attributes("Email").Value & " ")
 
                     End If
                 End If
             End If
             invokedcommand = "8"
 
-            If Not storechknode.Attributes("DLNumber").Value = "" Then
-                BillReport.lblDLNo.Text = storechknode.Attributes("DLNumber").Value
+            If Not storeNode.Attributes("DLNumber").Value = "" Then
+                BillReport.lblDLNo.Text = storeNode.Attributes("DLNumber").Value
             End If
             BillReport.lblStoreAdd.Text = sContact.ToString
             If Not (bhNode.Attributes("StoreGSTIN").Value = "") Then
@@ -491,7 +490,7 @@ Public Class DortaTia
             Trace.Write("")
 
             invokedcommand = "10"
-            BillReport.lblInvoiceNo.Text = customerGroupCode
+            BillReport.lblInvoiceNo.Text = invoiceNumber
 
             invokedcommand = "10.A"
 
